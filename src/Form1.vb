@@ -21,72 +21,74 @@ Partial Public Class Form1
 
     Private Sub btnSaveNewSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveNewSetup.Click
 
-        Dim srFileWrite As System.IO.StreamWriter
+        Try
+            ' The path is relative to the root of the current drive, and any existing file is
+            ' overwritten. The line order here must match the read order in Form1_Load exactly,
+            ' because the loader reads by position, not by label.
+            Using srFileWrite As New System.IO.StreamWriter("\Cmag.ini")
 
+                ' Each label is padded to exactly 14 characters so the value starts at column 15, which is
+                ' where Form1_Load cuts with Mid(line, 15). For example, "GPS:          True" gives
+                ' "True". Changing a label's width shifts every value it reads.
+                srFileWrite.WriteLine("Survay name:  {0}", txtSurvayName.Text)
+                srFileWrite.WriteLine("Operator name:{0}", txtOperatorName.Text)
+                srFileWrite.WriteLine("Latitude:     {0}", txtLatitude.Text)
+                srFileWrite.WriteLine("Longitude:    {0}", txtLongitude.Text)
+                srFileWrite.WriteLine("Altitude:     {0}", txtAltitude.Text)
+                srFileWrite.WriteLine("Line:         {0}", tboxLine.Text)
+                srFileWrite.WriteLine("Station:      {0}", tboxStation.Text)
+                srFileWrite.WriteLine("Stat. inc:    {0}", tboxStationInc.Text)
+                srFileWrite.WriteLine("Line inc:     {0}", tboxLineInc.Text)
+                ' Combo boxes are stored as SelectedIndex, so -1 means nothing was selected. Reordering or
+                ' inserting designer items changes what a saved index means.
+                srFileWrite.WriteLine("Line Dir:     {0}", ComboBoxLineDir.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Station Dir:  {0}", ComboBoxStationDir.SelectedIndex.ToString)
 
-        ' The path is relative to the root of the current drive, and any existing file is
-        ' overwritten. The line order here must match the read order in Form1_Load exactly,
-        ' because the loader reads by position, not by label.
-        srFileWrite = New System.IO.StreamWriter("\Cmag.ini")
+                srFileWrite.WriteLine("AutoStatinc:  {0}", CheckBoxAutoStationInc.Checked)
+                srFileWrite.WriteLine("Mode:         {0}", ComboBoxMode.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Rate:         {0}", ComboBoxReadTime.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Cycle time:   {0}", tboxCycleTime.Text)
+                srFileWrite.WriteLine("Field:        {0}", tboxField.Text)
+                srFileWrite.WriteLine("Base Field:   {0}", tboxBaseField.Text)
+                srFileWrite.WriteLine("BW:           {0}", ComboBoxBW.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Pitch:        {0}", txtPitch.Text)
+                srFileWrite.WriteLine("Sensor Sep:   {0}", ComboBoxSensorSep.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Sensor 1:     {0}", RadioButton1.Checked.ToString)
+                srFileWrite.WriteLine("Sensor 2:     {0}", RadioButton2.Checked.ToString)
+                srFileWrite.WriteLine("Sensor 3:     {0}", RadioButton3.Checked.ToString)
+                srFileWrite.WriteLine("Sensor 4:     {0}", RadioButton4.Checked.ToString)
+                srFileWrite.WriteLine("Map nav:      {0}", CheckBoxMapNav.Checked.ToString)
+                srFileWrite.WriteLine("GPS:          {0}", CheckBoxUsingGPS.Checked.ToString)
 
-        ' Each label is padded to exactly 14 characters so the value starts at column 15, which is
-        ' where Form1_Load cuts with Mid(line, 15). For example, "GPS:          True" gives
-        ' "True". Changing a label's width shifts every value it reads.
-        srFileWrite.WriteLine("Survay name:  {0}", txtSurvayName.Text)
-        srFileWrite.WriteLine("Operator name:{0}", txtOperatorName.Text)
-        srFileWrite.WriteLine("Latitude:     {0}", txtLatitude.Text)
-        srFileWrite.WriteLine("Longitude:    {0}", txtLongitude.Text)
-        srFileWrite.WriteLine("Altitude:     {0}", txtAltitude.Text)
-        srFileWrite.WriteLine("Line:         {0}", tboxLine.Text)
-        srFileWrite.WriteLine("Station:      {0}", tboxStation.Text)
-        srFileWrite.WriteLine("Stat. inc:    {0}", tboxStationInc.Text)
-        srFileWrite.WriteLine("Line inc:     {0}", tboxLineInc.Text)
-        ' Combo boxes are stored as SelectedIndex, so -1 means nothing was selected. Reordering or
-        ' inserting designer items changes what a saved index means.
-        srFileWrite.WriteLine("Line Dir:     {0}", ComboBoxLineDir.SelectedIndex.ToString)
-        srFileWrite.WriteLine("Station Dir:  {0}", ComboBoxStationDir.SelectedIndex.ToString)
+                srFileWrite.WriteLine("GPS Offset:   {0}", txtGPSOffset.Text)
+                srFileWrite.WriteLine("Graph Data:   {0}", ComboBoxGraphData.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Graph Scl:    {0}", ComboBoxScaleGraphic.SelectedIndex.ToString)
 
-        srFileWrite.WriteLine("AutoStatinc:  {0}", CheckBoxAutoStationInc.Checked)
-        srFileWrite.WriteLine("Mode:         {0}", ComboBoxMode.SelectedIndex.ToString)
-        srFileWrite.WriteLine("Rate:         {0}", ComboBoxReadTime.SelectedIndex.ToString)
-        srFileWrite.WriteLine("Cycle time:   {0}", tboxCycleTime.Text)
-        srFileWrite.WriteLine("Field:        {0}", tboxField.Text)
-        srFileWrite.WriteLine("Base Field:   {0}", tboxBaseField.Text)
-        srFileWrite.WriteLine("BW:           {0}", ComboBoxBW.SelectedIndex.ToString)
-        srFileWrite.WriteLine("Pitch:        {0}", txtPitch.Text)
-        srFileWrite.WriteLine("Sensor Sep:   {0}", ComboBoxSensorSep.SelectedIndex.ToString)
-        srFileWrite.WriteLine("Sensor 1:     {0}", RadioButton1.Checked.ToString)
-        srFileWrite.WriteLine("Sensor 2:     {0}", RadioButton2.Checked.ToString)
-        srFileWrite.WriteLine("Sensor 3:     {0}", RadioButton3.Checked.ToString)
-        srFileWrite.WriteLine("Sensor 4:     {0}", RadioButton4.Checked.ToString)
-        srFileWrite.WriteLine("Map nav:      {0}", CheckBoxMapNav.Checked.ToString)
-        srFileWrite.WriteLine("GPS:          {0}", CheckBoxUsingGPS.Checked.ToString)
+                srFileWrite.WriteLine("WP File:      {0}", SaveWPFileName.Text)
+                srFileWrite.WriteLine("MapInfo:      {0}", SaveMapInfoFileName.Text)
+                srFileWrite.WriteLine("MapFile:      {0}", MapFile.Text)
+                srFileWrite.WriteLine("GPS Log:      {0}", ComboBoxGPSCOO.SelectedIndex.ToString)
 
-        srFileWrite.WriteLine("GPS Offset:   {0}", txtGPSOffset.Text)
-        srFileWrite.WriteLine("Graph Data:   {0}", ComboBoxGraphData.SelectedIndex.ToString)
-        srFileWrite.WriteLine("Graph Scl:    {0}", ComboBoxScaleGraphic.SelectedIndex.ToString)
+                srFileWrite.WriteLine("dX:           {0}", txtboxdX.Text)
+                srFileWrite.WriteLine("dY:           {0}", txtboxdY.Text)
+                srFileWrite.WriteLine("dZ:           {0}", txtboxdZ.Text)
 
-        srFileWrite.WriteLine("WP File:      {0}", SaveWPFileName.Text)
-        srFileWrite.WriteLine("MapInfo:      {0}", SaveMapInfoFileName.Text)
-        srFileWrite.WriteLine("MapFile:      {0}", MapFile.Text)
-        srFileWrite.WriteLine("GPS Log:      {0}", ComboBoxGPSCOO.SelectedIndex.ToString)
+                srFileWrite.WriteLine("Ext Sel:      {0}", CheckBoxExtGPS.Checked.ToString)
+                srFileWrite.WriteLine("Ext Baud:     {0}", ComboBoxExtBaud.SelectedIndex.ToString)
 
-        srFileWrite.WriteLine("dX:           {0}", txtboxdX.Text)
-        srFileWrite.WriteLine("dY:           {0}", txtboxdY.Text)
-        srFileWrite.WriteLine("dZ:           {0}", txtboxdZ.Text)
+                srFileWrite.WriteLine("Nav thre.:    {0}", txtNavThreshold.Text)
+                srFileWrite.WriteLine("Nav Col:      {0}", ComboBoxColor.SelectedIndex.ToString)
+                srFileWrite.WriteLine("H1 trace:     {0}", CheckBoxTrace.Checked.ToString)
+                srFileWrite.WriteLine("Off Course:   {0}", CheckBoxOffCourse.Checked.ToString)
 
-        srFileWrite.WriteLine("Ext Sel:      {0}", CheckBoxExtGPS.Checked.ToString)
-        srFileWrite.WriteLine("Ext Baud:     {0}", ComboBoxExtBaud.SelectedIndex.ToString)
-
-        srFileWrite.WriteLine("Nav thre.:    {0}", txtNavThreshold.Text)
-        srFileWrite.WriteLine("Nav Col:      {0}", ComboBoxColor.SelectedIndex.ToString)
-        srFileWrite.WriteLine("H1 trace:     {0}", CheckBoxTrace.Checked.ToString)
-        srFileWrite.WriteLine("Off Course:   {0}", CheckBoxOffCourse.Checked.ToString)
-
-        srFileWrite.WriteLine("Ellipsoid:    {0}", ComboBoxEllipsoid.SelectedIndex.ToString)
-        srFileWrite.WriteLine("AutoDataBK:   {0}", CBAutoDataBackup.Checked.ToString)
-
-        srFileWrite.Close()
+                srFileWrite.WriteLine("Ellipsoid:    {0}", ComboBoxEllipsoid.SelectedIndex.ToString)
+                srFileWrite.WriteLine("AutoDataBK:   {0}", CBAutoDataBackup.Checked.ToString)
+            End Using
+        Catch ex As Exception
+            ' Without write rights, or when a write fails part way, nothing more is saved; the
+            ' writer is already closed by End Using, so the file is not left locked.
+            MessageBox.Show("Setup not saved: " & ex.Message, "INI FILE ERROR", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+        End Try
 
     End Sub
 

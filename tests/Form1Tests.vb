@@ -254,4 +254,17 @@ Public Class Form1Tests
         CType(Ctl(f, "btnSaveNewSetup"), Button).PerformClick()
         Assert.Equal(FileLines(), File.ReadAllLines(IniPath))
     End Sub
+
+    <Fact>
+    Public Sub SaveThatCannotWriteShowsDialogAndKeepsRunning()
+        Dim f = ShowForm()
+        ' A folder at the file's path denies the write, as a drive root without write rights does.
+        Directory.CreateDirectory(IniPath)
+        Try
+            CType(Ctl(f, "btnSaveNewSetup"), Button).PerformClick()
+        Finally
+            Directory.Delete(IniPath)
+        End Try
+        Assert.True(DialogSeen)
+    End Sub
 End Class
